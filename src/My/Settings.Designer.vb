@@ -215,7 +215,7 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public Property ConnectionSetting() As String
+        Public Property con() As String
             Get
                 Return CType(Me("con"),String)
             End Get
@@ -251,7 +251,7 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public Property LfpDub() As String
+        Public Property lfpdub() As String
             Get
                 Return CType(Me("lfpdub"),String)
             End Get
@@ -296,6 +296,19 @@ Namespace My
             End Set
         End Property
     End Class
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.BrateRio.My.MySettings
+            Get
+                Return Global.BrateRio.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
 
 <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
