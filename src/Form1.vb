@@ -283,7 +283,7 @@ Public Class Form1
     ''' </summary>
     Public Sub trialconnection()
         If PingSettings.Settings.con = "tuy" AndAlso PingSettings.Settings.dispcon = "DOWN" Then
-            Dim arguments As String = ResourceLookup.bs(854469815) & AppHost.MainWindow.Form2.UserNameTextBox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
+            Dim arguments As String = ResourceLookup.bs(854469815) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
             ' This branch uses Processcmdbrowser, unlike the matching branch in the other two
             ' methods, so Processcmdbrowser_Exited reports its exit.
             Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854469637)
@@ -306,7 +306,7 @@ Public Class Form1
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
         ElseIf PingSettings.Settings.con = "tuy" Then
-            Dim arguments As String = ResourceLookup.bs(854467535) & AppHost.MainWindow.Form2.UserNameTextBox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
+            Dim arguments As String = ResourceLookup.bs(854467535) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
             processCMDcon.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854467557)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
@@ -348,7 +348,7 @@ Public Class Form1
     ''' </summary>
     Public Sub memberconnection()
         If PingSettings.Settings.con = "tuy" AndAlso PingSettings.Settings.dispcon = "DOWN" Then
-            Dim arguments As String = ResourceLookup.bs(854469815) & AppHost.MainWindow.Form2.UserNameTextBox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
+            Dim arguments As String = ResourceLookup.bs(854469815) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
             processCMDcon.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854469637)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
@@ -367,7 +367,7 @@ Public Class Form1
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
         ElseIf PingSettings.Settings.con = "tuy" Then
-            Dim arguments As String = ResourceLookup.bs(854467535) & AppHost.MainWindow.Form2.UserNameTextBox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
+            Dim arguments As String = ResourceLookup.bs(854467535) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
             processCMDcon.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854467557)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
@@ -402,7 +402,7 @@ Public Class Form1
         ElseIf PingSettings.Settings.con = "len" AndAlso ModeLabel.Text = ResourceLookup.bs(854467295) Then
             ' The key and the suffix are joined before encoding, so the helper receives them as
             ' one Base64 field.
-            Dim argument4 As String = ResourceLookup.bs(854469663) & ToBase64(PingSettings.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(AppHost.MainWindow.Form2.UserNameTextBox.Text) & ResourceLookup.bs(854467415) & ToBase64(KeyLabel.Text & ResourceLookup.bs(854469744))
+            Dim argument4 As String = ResourceLookup.bs(854469663) & ToBase64(PingSettings.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(AppHost.MainWindow.Form2.userbox.Text) & ResourceLookup.bs(854467415) & ToBase64(KeyLabel.Text & ResourceLookup.bs(854469744))
             Dim processBA4 As New Process
             processBA4.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
             processBA4.StartInfo.Arguments = argument4
@@ -563,7 +563,7 @@ Public Class Form1
             If gameProcesses.Count() > 0 Then
                 MessageBox.Show(ResourceLookup.bs(854466857))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.UserNameTextBox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
                 Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
@@ -596,7 +596,7 @@ Public Class Form1
             If gameProcesses.Count() > 0 Then
                 MessageBox.Show(ResourceLookup.bs(854466586))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.UserNameTextBox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
                 Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
@@ -627,7 +627,7 @@ Public Class Form1
             If gameProcesses.Count() > 0 Then
                 MessageBox.Show(ResourceLookup.bs(854468576))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.UserNameTextBox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
                 Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
@@ -658,7 +658,7 @@ Public Class Form1
             If gameProcesses.Count() > 0 Then
                 MessageBox.Show(ResourceLookup.bs(854468520))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.UserNameTextBox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
                 Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
@@ -689,7 +689,7 @@ Public Class Form1
             If gameProcesses.Count() > 0 Then
                 MessageBox.Show(ResourceLookup.bs(854468464))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.UserNameTextBox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
                 Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
@@ -843,7 +843,7 @@ Public Class Form1
             csrProcess.Kill()
         Next
         If MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-            Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.UserNameTextBox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+            Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
             Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
             Processcmdbrowser.StartInfo.Arguments = arguments
             Processcmdbrowser.StartInfo.UseShellExecute = False

@@ -94,10 +94,10 @@ Public Class Form2
                 activatebutton.Visible = True
             End If
         Else
-            Form1.StatusCaptionLabel.Text = s.bannedcaption
-            Form1.MessageCaptionLabel.Text = s.currentmessage
-            Form1.Label40.Text = s.banned
-            Form1.Label15.Text = (login) & s.lesson
+            Form1.AccountLabel.Text = s.bannedcaption
+            Form1.ExpiryDateLabel.Text = s.currentmessage
+            Form1.MemberTextLabel.Text = s.banned
+            Form1.ExpiryTextLabel.Text = (login) & s.lesson
             Me.Hide()
             Form1.Show()
         End If
@@ -192,12 +192,12 @@ Public Class Form2
                 MessageBox.Show(s.updating)
             ElseIf replybox.Lines(1) = s.appver & Session.GetMyVersion() AndAlso replybox.Lines(0) = "loggedin" Then
                 Try
-                    Form1.Label40.Text = (s.loggedin)
+                    Form1.MemberTextLabel.Text = (s.loggedin)
                     ' Remove(0, 4) drops a four-character prefix, so "abcd30" shows "30". A line
                     ' shorter than four characters throws, and the Catch shows s.errorcontact.
-                    Form1.Label15.Text = (replybox.Lines(2)).Remove(0, 4)
-                    Form1.Label14.Text = (replybox.Lines(3)).Remove(0, 4)
-                    Form1.Label42.Text = (Session.GetMyVersion)
+                    Form1.ExpiryTextLabel.Text = (replybox.Lines(2)).Remove(0, 4)
+                    Form1.KeyLabel.Text = (replybox.Lines(3)).Remove(0, 4)
+                    Form1.FooterLabel.Text = (Session.GetMyVersion)
                     Me.Hide()
                     Form1.Show()
                 Catch logex As Exception
@@ -206,10 +206,10 @@ Public Class Form2
 
             ElseIf replybox.Lines(1) = s.appver & Session.GetMyVersion() AndAlso replybox.Lines(0) = s.expiredreply Then
                 Try
-                    Form1.Label40.Text = (s.tabat)
-                    Form1.Button16.Visible = True
-                    Form1.Label15.Text = (s.upds)
-                    Form1.Label42.Text = (Session.GetMyVersion)
+                    Form1.MemberTextLabel.Text = (s.tabat)
+                    Form1.ConnectButton.Visible = True
+                    Form1.ExpiryTextLabel.Text = (s.upds)
+                    Form1.FooterLabel.Text = (Session.GetMyVersion)
                     Me.Hide()
                     Form1.Show()
                 Catch validex As Exception

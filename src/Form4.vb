@@ -27,7 +27,7 @@ Public Class form4
     ''' whatever display holds at close, even if nothing was picked this time.
     ''' </summary>
     Private Sub form4_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        AppHost.MainWindow().dt().pingbox.Text = PingSettings.Settings().display
+        AppHost.MainWindow().dt().ServerSelectLabel.Text = PingSettings.Settings().display
     End Sub
 
     ''' <summary>
