@@ -791,8 +791,8 @@ Public Class Form1
                 ' The listener runs on its own thread because Receive blocks. It is never started
                 ' in GME mode.
                 Dim listener As New System.Threading.Thread(AddressOf ListenUdp)
-                listener.Start()
                 UdpLoopLabel.Text = ResourceLookup.bs(854469857)
+                listener.Start()
             Catch ex As Exception
                 MessageBox.Show(ResourceLookup.bs(854468228))
             End Try
