@@ -1,0 +1,83 @@
+''' <summary>The server picker (form4), the DVR settings window (Form7) and the settings.</summary>
+Public Class SettingsWindowsTests
+
+    <Fact>
+    Public Sub PickingALocationSavesItAndShowsThePing()
+        Run(Sub()
+                Dim picker = AppHost.MainWindow.OptionsForm
+                picker.Show()
+                picker.WestCoast1MenuItem.PerformClick()
+                Assert.Equal("Los Angeles", picker.DisplayLabel.Text)
+                Settings.Reload()
+                Assert.Equal("Los Angeles", Settings.display)
+                Assert.Equal("203.0.113.1", Settings.server)
+                Assert.True(Integer.TryParse(picker.PingLabel.Text, Nothing))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PingAgainPingsTheSavedServer()
+        Run(Sub()
+                Settings.server = "127.0.0.1"
+                Dim picker = AppHost.MainWindow.OptionsForm
+                picker.Show()
+                Fire(picker.PingButton, "OnClick")
+                Assert.True(Integer.TryParse(picker.PingLabel.Text, Nothing))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingThePickerShowsTheSavedNameOnTheMainWindow()
+        Run(Sub()
+                Settings.display = "Berlin"
+                Dim picker = AppHost.MainWindow.OptionsForm
+                picker.Show()
+                Assert.Equal("Berlin", picker.DisplayLabel.Text)
+                Fire(picker.CloseButton, "OnClick")
+                Assert.Equal("Berlin", AppHost.MainWindow.dt().ServerSelectLabel.Text)
+
+                Settings.display = "Paris"
+                picker = AppHost.MainWindow.OptionsForm
+                picker.Show()
+                picker.Close()
+                Assert.Equal("Paris", AppHost.MainWindow.dt().ServerSelectLabel.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DvrSettingsLoadTheTicksAndAClickSavesItAndClosesTheLoginWindow()
+        Run(Sub()
+                Settings.gmedet = "True"
+                Settings.dvrset = "False"
+                Dim loginWindow = AppHost.MainWindow.Form2
+                Dim dvr = AppHost.MainWindow.ProfileForm
+                dvr.Show()
+                Assert.True(dvr.GmeCheckBox.Checked)
+                Assert.False(dvr.CheckBox1dvr.Checked)
+                Fire(dvr.CheckBox1dvr, "OnClick")
+                Assert.True(WaitUntil(Function() Messages.Count > 0))
+                Settings.Reload()
+                Assert.Equal("True", Settings.dvrset)
+                Assert.True(loginWindow.IsDisposed)
+
+                Fire(dvr.GmeCheckBox, "OnClick")
+                Settings.Reload()
+                Assert.Equal("False", Settings.gmedet)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EverySettingIsSavedAndReadBackUnderItsOwnName()
+        Run(Sub()
+                Dim names = {"server", "display", "con", "dispcon", "dir", "dvrset", "gmedet", "lfpdub", "user", "pass"}
+                For Each name In names
+                    Settings(name) = "value of " & name
+                Next
+                Settings.Save()
+                Settings.Reload()
+                For Each name In names
+                    Assert.Equal("value of " & name, CStr(CallByName(Settings, name, CallType.Get)))
+                Next
+            End Sub)
+    End Sub
+End Class
