@@ -13,6 +13,8 @@ Module Ui
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Root As String = FindRoot(AppDomain.CurrentDomain.BaseDirectory)
     Public ReadOnly App As String = Path.Combine(Root, "build", "app")
+    ''' <summary>The helpers' logs: in the program's folder, and beside it for the hidden helpers.</summary>
+    Private ReadOnly LogFiles As String() = {Path.Combine(App, "helpers.log"), Path.Combine(Root, "build", "helpers.log")}
     Private ReadOnly work As New Concurrent.BlockingCollection(Of Action)
     Private uiThread As Thread
 
@@ -81,7 +83,7 @@ Module Ui
         KillHelpers()
         Pump(100)
         Messages.Clear()
-        For Each logFile In {Path.Combine(App, "helpers.log"), Path.Combine(Root, "build", "helpers.log")}
+        For Each logFile In LogFiles
             File.Delete(logFile)
         Next
     End Sub
@@ -98,7 +100,7 @@ Module Ui
     ''' <summary>What the helper stand-ins wrote, both the ones in the folder and the hidden ones beside it.</summary>
     Public Function HelperLog() As String
         Dim text = ""
-        For Each logFile In {Path.Combine(App, "helpers.log"), Path.Combine(Root, "build", "helpers.log")}
+        For Each logFile In LogFiles
             If File.Exists(logFile) Then text &= File.ReadAllText(logFile)
         Next
         Return text
