@@ -15,8 +15,8 @@ Public Class Form1
     ''' </summary>
     Public Sub New()
 
-        processCMDcon = New Process
-        Processcmdbrowser = New Process
+        processCMDcon = New Process With {.SynchronizingObject = Me}
+        Processcmdbrowser = New Process With {.SynchronizingObject = Me}
 
         ' This call is required by the designer.
         InitializeComponent()
@@ -53,10 +53,9 @@ Public Class Form1
             equation = "leg" & sysTime.Year * sysTime.Year + sysTime.Month * sysTime.Day + sysTime.Day * sysTime.Day
 
             Dim processpython As New Process
-            ' The helpers are looked up in the current working directory, not the executable's
-            ' folder. Starting the program from another directory makes every Start of this kind
-            ' throw.
-            processpython.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\dnsEngine.exe"
+            ' The helpers are looked up in the executable's folder, whatever the working
+            ' directory the program was started from.
+            processpython.StartInfo.FileName = My.Application.Info.DirectoryPath + "\dnsEngine.exe"
             processpython.StartInfo.Arguments = equation
             processpython.StartInfo.UseShellExecute = False
             processpython.StartInfo.CreateNoWindow = True
@@ -67,7 +66,7 @@ Public Class Form1
             Dim equation3 As String = "udp" & sysTime.Year * sysTime.Year + sysTime.Month * sysTime.Day + sysTime.Day * sysTime.Day
 
             Dim processpython As New Process
-            processpython.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\dnsEngine.exe"
+            processpython.StartInfo.FileName = My.Application.Info.DirectoryPath + "\dnsEngine.exe"
             processpython.StartInfo.Arguments = equation3
             processpython.StartInfo.UseShellExecute = False
             processpython.StartInfo.CreateNoWindow = True
@@ -126,7 +125,7 @@ Public Class Form1
         Dim argument As String = " A"
 
         Dim processBA As New Process
-        processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+        processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
         processBA.StartInfo.Arguments = argument
         processBA.StartInfo.UseShellExecute = False
         processBA.StartInfo.CreateNoWindow = True
@@ -163,7 +162,7 @@ Public Class Form1
 
             Dim argument5 As String = " El"
             Dim processBA5 As New Process
-            processBA5.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA5.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA5.StartInfo.Arguments = argument5
             processBA5.StartInfo.UseShellExecute = False
             processBA5.StartInfo.CreateNoWindow = True
@@ -206,7 +205,14 @@ Public Class Form1
     ''' message box.
     ''' </summary>
     Private Sub ListenUdp()
-        Dim client As New System.Net.Sockets.UdpClient(12966)
+        Dim client As System.Net.Sockets.UdpClient
+        Try
+            client = New System.Net.Sockets.UdpClient(12966)
+        Catch ex As Exception
+            UdpLoopLabel.Text = "A"
+            MessageBox.Show(ResourceLookup.bs(854469986))
+            Exit Sub
+        End Try
         While UdpLoopLabel.Text = ResourceLookup.bs(854469857)
             Try
                 ' Receive overwrites remote with the sender's endpoint. The loopback value is only
@@ -222,6 +228,7 @@ Public Class Form1
                 MessageBox.Show(ResourceLookup.bs(854469986))
             End Try
         End While
+        client.Close()
     End Sub
 
     Private Sub ConnectTimer_Tick(sender As Object, e As System.EventArgs) Handles ConnectTimer.Tick
@@ -230,7 +237,7 @@ Public Class Form1
         ConnectTimer.Enabled = False
         Dim argument As String = ResourceLookup.bs(854469873)
         Dim processBA As New Process
-        processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+        processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
         processBA.StartInfo.Arguments = argument
         processBA.StartInfo.UseShellExecute = False
         processBA.StartInfo.CreateNoWindow = True
@@ -286,7 +293,7 @@ Public Class Form1
             Dim arguments As String = ResourceLookup.bs(854469815) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
             ' This branch uses Processcmdbrowser, unlike the matching branch in the other two
             ' methods, so Processcmdbrowser_Exited reports its exit.
-            Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854469637)
+            Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854469637)
             Processcmdbrowser.StartInfo.Arguments = arguments
             Processcmdbrowser.StartInfo.UseShellExecute = False
             Processcmdbrowser.StartInfo.CreateNoWindow = True
@@ -296,7 +303,7 @@ Public Class Form1
             TunnelLabel.Text = ResourceLookup.bs(854469767)
             Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
             Dim processBA As New Process
-            processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA.StartInfo.Arguments = argument2
             processBA.StartInfo.UseShellExecute = False
             processBA.StartInfo.CreateNoWindow = True
@@ -307,7 +314,7 @@ Public Class Form1
             PlinkTimer.Enabled = True
         ElseIf PingSettings.Settings.con = "tuy" Then
             Dim arguments As String = ResourceLookup.bs(854467535) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
-            processCMDcon.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854467557)
+            processCMDcon.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854467557)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
             processCMDcon.StartInfo.CreateNoWindow = False
@@ -317,7 +324,7 @@ Public Class Form1
             TunnelLabel.Text = ResourceLookup.bs(854467581)
             Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
             Dim processBA As New Process
-            processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA.StartInfo.Arguments = argument2
             processBA.StartInfo.UseShellExecute = False
             processBA.StartInfo.CreateNoWindow = True
@@ -330,7 +337,7 @@ Public Class Form1
             ' the command line.
             Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(PingSettings.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467490)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467423))
             Dim processBA3 As New Process
-            processBA3.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA3.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA3.StartInfo.Arguments = argument3
             processBA3.StartInfo.UseShellExecute = False
             processBA3.StartInfo.CreateNoWindow = True
@@ -349,7 +356,7 @@ Public Class Form1
     Public Sub memberconnection()
         If PingSettings.Settings.con = "tuy" AndAlso PingSettings.Settings.dispcon = "DOWN" Then
             Dim arguments As String = ResourceLookup.bs(854469815) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
-            processCMDcon.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854469637)
+            processCMDcon.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854469637)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
             processCMDcon.StartInfo.CreateNoWindow = True
@@ -359,7 +366,7 @@ Public Class Form1
             TunnelLabel.Text = ResourceLookup.bs(854469767)
             Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
             Dim processBA As New Process
-            processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA.StartInfo.Arguments = argument2
             processBA.StartInfo.UseShellExecute = False
             processBA.StartInfo.CreateNoWindow = True
@@ -368,7 +375,7 @@ Public Class Form1
             PlinkTimer.Enabled = True
         ElseIf PingSettings.Settings.con = "tuy" Then
             Dim arguments As String = ResourceLookup.bs(854467535) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
-            processCMDcon.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854467557)
+            processCMDcon.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854467557)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
             processCMDcon.StartInfo.CreateNoWindow = False
@@ -378,7 +385,7 @@ Public Class Form1
             TunnelLabel.Text = ResourceLookup.bs(854467581)
             Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
             Dim processBA As New Process
-            processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA.StartInfo.Arguments = argument2
             processBA.StartInfo.UseShellExecute = False
             processBA.StartInfo.CreateNoWindow = True
@@ -389,7 +396,7 @@ Public Class Form1
         If PingSettings.Settings.con = "len" AndAlso ModeLabel.Text = "BrateRio" Then
             Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(PingSettings.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467333)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467370))
             Dim processBA3 As New Process
-            processBA3.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA3.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA3.StartInfo.Arguments = argument3
             processBA3.StartInfo.UseShellExecute = False
             processBA3.StartInfo.CreateNoWindow = True
@@ -404,7 +411,7 @@ Public Class Form1
             ' one Base64 field.
             Dim argument4 As String = ResourceLookup.bs(854469663) & ToBase64(PingSettings.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(AppHost.MainWindow.Form2.userbox.Text) & ResourceLookup.bs(854467415) & ToBase64(KeyLabel.Text & ResourceLookup.bs(854469744))
             Dim processBA4 As New Process
-            processBA4.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA4.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA4.StartInfo.Arguments = argument4
             processBA4.StartInfo.UseShellExecute = False
             processBA4.StartInfo.CreateNoWindow = True
@@ -422,7 +429,7 @@ Public Class Form1
     Public Sub evaluationconnection()
         If PingSettings.Settings.con = "tuy" AndAlso PingSettings.Settings.dispcon = "DOWN" Then
             Dim arguments As String = ResourceLookup.bs(854467303) & PingSettings.Settings.server & ResourceLookup.bs(854467225)
-            processCMDcon.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854469637)
+            processCMDcon.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854469637)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
             processCMDcon.StartInfo.CreateNoWindow = True
@@ -432,7 +439,7 @@ Public Class Form1
             TunnelLabel.Text = ResourceLookup.bs(854469767)
             Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
             Dim processBA As New Process
-            processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA.StartInfo.Arguments = argument2
             processBA.StartInfo.UseShellExecute = False
             processBA.StartInfo.CreateNoWindow = True
@@ -441,7 +448,7 @@ Public Class Form1
             PlinkTimer.Enabled = True
         ElseIf PingSettings.Settings.con = "tuy" Then
             Dim arguments As String = ResourceLookup.bs(854467258) & PingSettings.Settings.server & ResourceLookup.bs(854467225)
-            processCMDcon.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854467557)
+            processCMDcon.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854467557)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
             processCMDcon.StartInfo.CreateNoWindow = False
@@ -452,7 +459,7 @@ Public Class Form1
             ConnectButton.Visible = False
             Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
             Dim processBA As New Process
-            processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA.StartInfo.Arguments = argument2
             processBA.StartInfo.UseShellExecute = False
             processBA.StartInfo.CreateNoWindow = True
@@ -462,7 +469,7 @@ Public Class Form1
         ElseIf PingSettings.Settings.con = "len" Then
             Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(PingSettings.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467173)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467095))
             Dim processBA3 As New Process
-            processBA3.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+            processBA3.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA3.StartInfo.Arguments = argument3
             processBA3.StartInfo.UseShellExecute = False
             processBA3.StartInfo.CreateNoWindow = True
@@ -481,7 +488,7 @@ Public Class Form1
         PlinkTimer.Enabled = False
         Dim argument As String = ResourceLookup.bs(854469873)
         Dim processBA As New Process
-        processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+        processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
         processBA.StartInfo.Arguments = argument
         processBA.StartInfo.UseShellExecute = False
         processBA.StartInfo.CreateNoWindow = True
@@ -564,7 +571,7 @@ Public Class Form1
                 MessageBox.Show(ResourceLookup.bs(854466857))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
                 Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
-                Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+                Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
                 Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -579,7 +586,7 @@ Public Class Form1
                 BrowserButton.Visible = False
             ElseIf EvaluationLabel.Text = ResourceLookup.bs(854468784) Then
                 Dim arguments As String = ResourceLookup.bs(854466626)
-                Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+                Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
                 Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -597,7 +604,7 @@ Public Class Form1
                 MessageBox.Show(ResourceLookup.bs(854466586))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
                 Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
-                Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+                Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
                 Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -610,7 +617,7 @@ Public Class Form1
                 BrowserButton.Visible = False
             ElseIf EvaluationLabel.Text = ResourceLookup.bs(854468784) Then
                 Dim arguments As String = ResourceLookup.bs(854466626)
-                Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+                Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
                 Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -628,7 +635,7 @@ Public Class Form1
                 MessageBox.Show(ResourceLookup.bs(854468576))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
                 Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
-                Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+                Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
                 Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -641,7 +648,7 @@ Public Class Form1
                 BrowserButton.Visible = False
             ElseIf EvaluationLabel.Text = ResourceLookup.bs(854468784) Then
                 Dim arguments As String = ResourceLookup.bs(854466626)
-                Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+                Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
                 Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -659,7 +666,7 @@ Public Class Form1
                 MessageBox.Show(ResourceLookup.bs(854468520))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
                 Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
-                Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+                Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
                 Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -672,7 +679,7 @@ Public Class Form1
                 BrowserButton.Visible = False
             ElseIf EvaluationLabel.Text = ResourceLookup.bs(854468784) Then
                 Dim arguments As String = ResourceLookup.bs(854466626)
-                Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+                Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
                 Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -690,7 +697,7 @@ Public Class Form1
                 MessageBox.Show(ResourceLookup.bs(854468464))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
                 Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
-                Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+                Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
                 Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -703,7 +710,7 @@ Public Class Form1
                 BrowserButton.Visible = False
             ElseIf EvaluationLabel.Text = ResourceLookup.bs(854468784) Then
                 Dim arguments As String = ResourceLookup.bs(854466626)
-                Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+                Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
                 Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -731,7 +738,7 @@ Public Class Form1
         BrowserButton.Visible = True
         Dim argument As String = ResourceLookup.bs(854468404) & ToBase64(PingSettings.Settings.dir)
         Dim processBA As New Process
-        processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+        processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
         processBA.StartInfo.Arguments = argument
         processBA.StartInfo.UseShellExecute = False
         processBA.StartInfo.CreateNoWindow = True
@@ -742,7 +749,7 @@ Public Class Form1
         BrowserLocalTimer.Enabled = False
         Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854468409)
         Dim processBA As New Process
-        processBA.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + "\CHMODcsr.exe"
+        processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
         processBA.StartInfo.Arguments = argument
         processBA.StartInfo.UseShellExecute = False
         processBA.StartInfo.CreateNoWindow = True
@@ -790,7 +797,7 @@ Public Class Form1
             Try
                 ' The listener runs on its own thread because Receive blocks. It is never started
                 ' in GME mode.
-                Dim listener As New System.Threading.Thread(AddressOf ListenUdp)
+                Dim listener As New System.Threading.Thread(AddressOf ListenUdp) With {.IsBackground = True}
                 UdpLoopLabel.Text = ResourceLookup.bs(854469857)
                 listener.Start()
             Catch ex As Exception
@@ -844,7 +851,7 @@ Public Class Form1
         Next
         If MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
             Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
-            Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+            Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
             Processcmdbrowser.StartInfo.Arguments = arguments
             Processcmdbrowser.StartInfo.UseShellExecute = False
             Processcmdbrowser.StartInfo.CreateNoWindow = False
@@ -854,7 +861,7 @@ Public Class Form1
             TunnelLabel.Text = ResourceLookup.bs(854467581)
         ElseIf EvaluationLabel.Text = ResourceLookup.bs(854468784) Then
             Dim arguments As String = ResourceLookup.bs(854466626)
-            Processcmdbrowser.StartInfo.FileName = System.IO.Directory.GetCurrentDirectory + ResourceLookup.bs(854466734)
+            Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
             Processcmdbrowser.StartInfo.Arguments = arguments
             Processcmdbrowser.StartInfo.UseShellExecute = False
             Processcmdbrowser.StartInfo.CreateNoWindow = False

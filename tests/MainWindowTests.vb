@@ -124,7 +124,18 @@ Public Class MainWindowTests
         Run(Sub()
                 Prepare("len")
                 Settings.gmedet = ""
-                Dim main = LogIn("loggedin")
+                ' A port that is taken: the listener says so and the program goes on.
+                Dim main As Form1
+                Using taken As New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
+                    ' Mono makes its sockets share a port; one that does not share it takes it.
+                    taken.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, False)
+                    taken.Bind(New Net.IPEndPoint(Net.IPAddress.Any, 12966))
+                    main = LogIn("loggedin")
+                    Fire(main.ConnectButton, "OnClick")
+                    Assert.True(WaitUntil(Function() Messages.Contains(ResourceLookup.bs(854469986))))
+                End Using
+                Global.BrateRio.My.MyProject.Forms.Form1 = Nothing
+                main = LogIn("loggedin")
                 Fire(main.ConnectButton, "OnClick")
                 Assert.True(WaitUntil(Function() main.UdpLoopLabel.Text = ResourceLookup.bs(854469857)))
                 Pump(300)

@@ -6,7 +6,8 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs every test body on one UI thread, since the forms' default instances live per thread,
-''' from the folder where the helper stand-ins are laid. While a body waits it pumps messages, and
+''' from another folder than the program's, where the helper stand-ins are laid (the test
+''' assembly is built there, unshadowed). While a body waits it pumps messages, and
 ''' it answers the program's message boxes, keeping their texts in Messages.
 ''' </summary>
 Module Ui
@@ -57,7 +58,7 @@ Module Ui
     End Sub
 
     Private Sub Serve()
-        Directory.SetCurrentDirectory(App)
+        Directory.SetCurrentDirectory(Root)
         Dim answer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler answer.Tick, Sub()
                                     For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
