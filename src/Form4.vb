@@ -1,8 +1,8 @@
 Imports System.Net.NetworkInformation
 ''' <summary>
 ''' Region picker window. Each location menu item stores a display name and a server address in
-''' PingSettings and saves them. It then pings that server and shows the round-trip time in
-''' PingLabel.
+''' PingSettings and saves them. It then pings that server and shows the round-trip time, or why
+''' there is none, in PingLabel.
 ''' </summary>
 Public Class form4
 
@@ -46,15 +46,19 @@ Public Class form4
         Dim PingSender As New Ping()
         Dim reply As PingReply
         ' Send blocks the UI thread until a reply arrives or the send times out, and the form does
-        ' not repaint meanwhile. If the send itself fails, a PingException leaves this handler
-        ' after the settings were already saved.
-        reply = PingSender.Send(PingSettings.Settings().server)
-        ' Only the second reply is kept and the first reply's time is discarded. Because there are
-        ' two sends, a host that never answers costs two timeouts before the label changes.
-        reply = PingSender.Send(PingSettings.Settings().server)
-        ' RoundtripTime is in milliseconds and is 0 whenever the reply status is not Success, so a
-        ' timeout shows as "0" rather than as an error.
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        ' not repaint meanwhile. If the send itself fails, the label shows why, after the settings
+        ' were already saved.
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            ' Only the second reply is kept and the first reply's time is discarded. Because there
+            ' are two sends, a host that never answers costs two timeouts before the label changes.
+            reply = PingSender.Send(PingSettings.Settings().server)
+            ' RoundtripTime is in milliseconds and is 0 whenever the reply status is not Success, so
+            ' a reply without success shows its status, such as a timeout, instead.
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub WestCoast2ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast2MenuItem.Click
@@ -64,9 +68,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub WestCoast3ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast3MenuItem.Click
@@ -76,9 +84,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub WestCoast31ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast31MenuItem.Click
@@ -88,9 +100,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub WestCoast4ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast4MenuItem.Click
@@ -100,9 +116,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub WestCoast5ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast5MenuItem.Click
@@ -112,9 +132,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
 
@@ -125,9 +149,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub WestCoast7ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast7MenuItem.Click
@@ -137,9 +165,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     ''' <summary>
@@ -153,9 +185,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub WestCoast8ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast8MenuItem.Click
@@ -165,9 +201,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub TexasAion1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TexasAion1MenuItem.Click
@@ -177,9 +217,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub TexasAion2ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TexasAion2MenuItem.Click
@@ -189,9 +233,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub TexasAion3ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TexasAion3MenuItem.Click
@@ -201,9 +249,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub TexasAion4ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TexasAion4MenuItem.Click
@@ -213,9 +265,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     ''' <summary>
@@ -229,9 +285,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     ''' <summary>
@@ -245,9 +305,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub Chicago1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles Chicago1MenuItem.Click
@@ -257,9 +321,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub Germany1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles Germany1MenuItem.Click
@@ -269,9 +337,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub Germany2ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles Germany2MenuItem.Click
@@ -281,9 +353,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub Netherlands1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles Netherlands1MenuItem.Click
@@ -293,9 +369,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub France1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles France1MenuItem.Click
@@ -306,8 +386,12 @@ Public Class form4
         Dim PingSender As New Ping()
         Dim reply As PingReply
         ' This handler sends one ping, not two, so the time shown here comes from the first reply.
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub England1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles England1MenuItem.Click
@@ -317,9 +401,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub EastCoast1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles EastCoast1MenuItem.Click
@@ -329,9 +417,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub EastCoast2ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles EastCoast2MenuItem.Click
@@ -341,9 +433,13 @@ Public Class form4
         PingSettings.Settings().Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
     ''' <summary>
@@ -356,14 +452,17 @@ Public Class form4
 
     ''' <summary>
     ''' Pings the last saved server again with a single send and does not change the stored
-    ''' settings. It has the same blocking, failure and zero-on-timeout behaviour as the menu
-    ''' handlers.
+    ''' settings. It blocks and reports a failed ping or send the same way as the menu handlers.
     ''' </summary>
     Private Sub button4_Click(sender As Object, e As System.EventArgs) Handles PingButton.Click
         Dim PingSender As New Ping()
         Dim reply As PingReply
-        reply = PingSender.Send(PingSettings.Settings().server)
-        PingLabel.Text = reply.RoundtripTime.ToString()
+        Try
+            reply = PingSender.Send(PingSettings.Settings().server)
+            PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
+        Catch ex As Exception
+            PingLabel.Text = ex.Message
+        End Try
     End Sub
 
 End Class

@@ -23,6 +23,15 @@ Public Class SettingsWindowsTests
                 picker.Show()
                 Fire(picker.PingButton, "OnClick")
                 Assert.True(Integer.TryParse(picker.PingLabel.Text, Nothing))
+
+                ' A server that does not answer shows the reply's status, and one that cannot be
+                ' reached why the ping failed, not a time.
+                Settings.server = "198.51.100.1"
+                Fire(picker.PingButton, "OnClick")
+                Assert.Equal("TimedOut", picker.PingLabel.Text)
+                Settings.server = "192.0.2.1"
+                Fire(picker.PingButton, "OnClick")
+                Assert.False(Integer.TryParse(picker.PingLabel.Text, Nothing))
             End Sub)
     End Sub
 
@@ -69,7 +78,7 @@ Public Class SettingsWindowsTests
     <Fact>
     Public Sub EverySettingIsSavedAndReadBackUnderItsOwnName()
         Run(Sub()
-                Dim names = {"server", "display", "con", "dispcon", "dir", "dvrset", "gmedet", "lfpdub", "user", "pass"}
+                Dim names = {"server", "display", "con", "con1", "con2", "dispcon", "dir", "dvrset", "gmedet", "lfpdub", "user", "pass"}
                 For Each name In names
                     Settings(name) = "value of " & name
                 Next

@@ -191,7 +191,7 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public Property ConnectionOne() As String
+        Public Property con1() As String
             Get
                 Return CType(Me("con1"),String)
             End Get
@@ -203,7 +203,7 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public Property ConnectionTwo() As String
+        Public Property con2() As String
             Get
                 Return CType(Me("con2"),String)
             End Get
