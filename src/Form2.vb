@@ -44,7 +44,7 @@ Public Class Form2
         If Process.GetProcessesByName(s.appname).Length > 1 Then
             Dim runningprocesses As Process() = Process.GetProcessesByName(s.appname)
             For Each theprocess As Process In runningprocesses
-                theprocess.Kill()
+                If theprocess.Id <> Process.GetCurrentProcess().Id Then theprocess.Kill()
             Next
         End If
         Dim currentdate As DateTime = DateTime.UtcNow
@@ -176,9 +176,10 @@ Public Class Form2
                 ' Escaping keeps "&" or "=" in the name or password from splitting the query
                 ' string.
                 siteurl = s.url & Uri.EscapeDataString(userbox.Text) & s.phppass & Uri.EscapeDataString(passbox.Text)
-                Dim web As New WebClient()
-                Dim wb As String = web.DownloadString(siteurl)
-                replybox.Text = (wb)
+                Using web As New WebClient()
+                    Dim wb As String = web.DownloadString(siteurl)
+                    replybox.Text = (wb)
+                End Using
             Catch siteex As Exception
                 loginavailable.Text = (s.errorhere)
                 MessageBox.Show(s.badconnection)

@@ -28,10 +28,12 @@ Public Class LoginWindowTests
     <Fact>
     Public Sub StartEndsDuplicateInstances()
         Run(Sub()
-                Dim first = StartNamed("BrateRio")
-                Dim second = StartNamed("BrateRio")
-                AppHost.MainWindow.Form2.Show()
-                Assert.True(first.WaitForExit(5000) AndAlso second.WaitForExit(5000))
+                ' The program started as its users start it ends the other instance, not itself.
+                Dim other = StartNamed("BrateRio")
+                Dim program = Process.Start(New ProcessStartInfo("mono", Path.Combine(App, "BrateRio.exe")) With {.UseShellExecute = False})
+                Assert.True(other.WaitForExit(15000))
+                Assert.False(program.WaitForExit(1000))
+                program.Kill()
             End Sub)
     End Sub
 
