@@ -44,7 +44,7 @@ Public Class Form1
 
         Dim sysTime As DateTime = DateTime.UtcNow
         Dim equation As String
-        If PingSettings.Settings.gmedet = "GME" Then
+        If My.Settings.gmedet = "GME" Then
             ' VB evaluates the arithmetic before the & concatenation, so the argument is the
             ' prefix followed by Year*Year + Month*Day + Day*Day. With year 100, month 3 and day 4
             ' that is 10000 + 12 + 16, giving "leg10028". UtcNow makes the value change at UTC
@@ -77,26 +77,26 @@ Public Class Form1
         ' restarts it at 2000 ms.
         DvrTimer.Enabled = True
         DvrTimer.Interval = 2000
-        If PingSettings.Settings.display = String.Empty Then
+        If My.Settings.display = String.Empty Then
             ServerSelectLabel.Text = "BrateRio"
         Else
-            ServerSelectLabel.Text = PingSettings.Settings.display
+            ServerSelectLabel.Text = My.Settings.display
         End If
-        If PingSettings.Settings.con = String.Empty Then
+        If My.Settings.con = String.Empty Then
             ' Defaults written and saved on first run. "len" selects the CHMODcsr command path in
             ' the connection methods, and "DOWN" makes the "tuy" path use the hidden-window
             ' helper.
-            PingSettings.Settings.con = "len"
-            PingSettings.Settings.Save()
+            My.Settings.con = "len"
+            My.Settings.Save()
         End If
-        If PingSettings.Settings.con = "tuy" Then
+        If My.Settings.con = "tuy" Then
             ConnectionLabel.Text = "TongBu/FDCN"
         Else
             ConnectionLabel.Text = "BrateRio"
         End If
-        If PingSettings.Settings.dispcon = String.Empty Then
-            PingSettings.Settings.dispcon = "DOWN"
-            PingSettings.Settings.Save()
+        If My.Settings.dispcon = String.Empty Then
+            My.Settings.dispcon = "DOWN"
+            My.Settings.Save()
         End If
 
 
@@ -109,7 +109,7 @@ Public Class Form1
     Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
 
 
-        AppHost.MainWindow.Form2.Close()
+        Form2.Close()
 
 
     End Sub
@@ -154,7 +154,7 @@ Public Class Form1
     Private Sub DvrTimer_Tick(sender As Object, e As System.EventArgs) Handles DvrTimer.Tick
         DvrTimer.Enabled = False
         ' "L" sends nothing. Any other value, including empty, sends " El" once.
-        If (PingSettings.Settings.dvrset = "L") Then
+        If (My.Settings.dvrset = "L") Then
 
 
 
@@ -269,18 +269,18 @@ Public Class Form1
     Private Sub OptionsButton_Click(sender As Object, e As System.EventArgs) Handles OptionsButton.Click
         ' TopMost is set after Show on every click, so the form is raised above other windows each
         ' time.
-        AppHost.MainWindow.OptionsForm.Show()
-        AppHost.MainWindow.OptionsForm.TopMost = True
+        form4.Show()
+        form4.TopMost = True
     End Sub
 
     Private Sub ProfileButton_Click(sender As Object, e As System.EventArgs) Handles ProfileButton.Click
-        AppHost.MainWindow.ProfileForm.Show()
-        AppHost.MainWindow.ProfileForm.TopMost = True
+        Form7.Show()
+        Form7.TopMost = True
     End Sub
 
     Private Sub SupportButton_Click(sender As Object, e As System.EventArgs) Handles SupportButton.Click
-        AppHost.MainWindow.SupportForm.Show()
-        AppHost.MainWindow.SupportForm.TopMost = True
+        form4.Show()
+        form4.TopMost = True
     End Sub
 
     ''' <summary>
@@ -289,8 +289,8 @@ Public Class Form1
     ''' these two values starts nothing.
     ''' </summary>
     Public Sub trialconnection()
-        If PingSettings.Settings.con = "tuy" AndAlso PingSettings.Settings.dispcon = "DOWN" Then
-            Dim arguments As String = ResourceLookup.bs(854469815) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
+        If My.Settings.con = "tuy" AndAlso My.Settings.dispcon = "DOWN" Then
+            Dim arguments As String = ResourceLookup.bs(854469815) & Form2.userbox.Text & ResourceLookup.bs(854469732) & My.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
             ' This branch uses Processcmdbrowser, unlike the matching branch in the other two
             ' methods, so Processcmdbrowser_Exited reports its exit.
             Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854469637)
@@ -312,8 +312,8 @@ Public Class Form1
             ' first.
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
-        ElseIf PingSettings.Settings.con = "tuy" Then
-            Dim arguments As String = ResourceLookup.bs(854467535) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
+        ElseIf My.Settings.con = "tuy" Then
+            Dim arguments As String = ResourceLookup.bs(854467535) & Form2.userbox.Text & ResourceLookup.bs(854469732) & My.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
             processCMDcon.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854467557)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
@@ -332,10 +332,10 @@ Public Class Form1
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
         End If
-        If PingSettings.Settings.con = "len" Then
+        If My.Settings.con = "len" Then
             ' Each field is Base64 encoded, so spaces or quotes in the server name cannot split
             ' the command line.
-            Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(PingSettings.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467490)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467423))
+            Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467490)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467423))
             Dim processBA3 As New Process
             processBA3.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA3.StartInfo.Arguments = argument3
@@ -354,8 +354,8 @@ Public Class Form1
     ''' between fixed values and the user name and key; a mode matching neither starts nothing.
     ''' </summary>
     Public Sub memberconnection()
-        If PingSettings.Settings.con = "tuy" AndAlso PingSettings.Settings.dispcon = "DOWN" Then
-            Dim arguments As String = ResourceLookup.bs(854469815) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
+        If My.Settings.con = "tuy" AndAlso My.Settings.dispcon = "DOWN" Then
+            Dim arguments As String = ResourceLookup.bs(854469815) & Form2.userbox.Text & ResourceLookup.bs(854469732) & My.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
             processCMDcon.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854469637)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
@@ -373,8 +373,8 @@ Public Class Form1
             processBA.Start()
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
-        ElseIf PingSettings.Settings.con = "tuy" Then
-            Dim arguments As String = ResourceLookup.bs(854467535) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854469732) & PingSettings.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
+        ElseIf My.Settings.con = "tuy" Then
+            Dim arguments As String = ResourceLookup.bs(854467535) & Form2.userbox.Text & ResourceLookup.bs(854469732) & My.Settings.server & ResourceLookup.bs(854469740) & KeyLabel.Text & ResourceLookup.bs(854469744)
             processCMDcon.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854467557)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
@@ -393,8 +393,8 @@ Public Class Form1
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
         End If
-        If PingSettings.Settings.con = "len" AndAlso ModeLabel.Text = "BrateRio" Then
-            Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(PingSettings.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467333)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467370))
+        If My.Settings.con = "len" AndAlso ModeLabel.Text = "BrateRio" Then
+            Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467333)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467370))
             Dim processBA3 As New Process
             processBA3.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA3.StartInfo.Arguments = argument3
@@ -406,10 +406,10 @@ Public Class Form1
             ConnectButton.Visible = False
             ConnectTimer.Interval = 1000
             ConnectTimer.Enabled = True
-        ElseIf PingSettings.Settings.con = "len" AndAlso ModeLabel.Text = ResourceLookup.bs(854467295) Then
+        ElseIf My.Settings.con = "len" AndAlso ModeLabel.Text = ResourceLookup.bs(854467295) Then
             ' The key and the suffix are joined before encoding, so the helper receives them as
             ' one Base64 field.
-            Dim argument4 As String = ResourceLookup.bs(854469663) & ToBase64(PingSettings.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(AppHost.MainWindow.Form2.userbox.Text) & ResourceLookup.bs(854467415) & ToBase64(KeyLabel.Text & ResourceLookup.bs(854469744))
+            Dim argument4 As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(Form2.userbox.Text) & ResourceLookup.bs(854467415) & ToBase64(KeyLabel.Text & ResourceLookup.bs(854469744))
             Dim processBA4 As New Process
             processBA4.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA4.StartInfo.Arguments = argument4
@@ -427,8 +427,8 @@ Public Class Form1
     ''' Evaluation mode passes only the server, never the user name or key.
     ''' </summary>
     Public Sub evaluationconnection()
-        If PingSettings.Settings.con = "tuy" AndAlso PingSettings.Settings.dispcon = "DOWN" Then
-            Dim arguments As String = ResourceLookup.bs(854467303) & PingSettings.Settings.server & ResourceLookup.bs(854467225)
+        If My.Settings.con = "tuy" AndAlso My.Settings.dispcon = "DOWN" Then
+            Dim arguments As String = ResourceLookup.bs(854467303) & My.Settings.server & ResourceLookup.bs(854467225)
             processCMDcon.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854469637)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
@@ -446,8 +446,8 @@ Public Class Form1
             processBA.Start()
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
-        ElseIf PingSettings.Settings.con = "tuy" Then
-            Dim arguments As String = ResourceLookup.bs(854467258) & PingSettings.Settings.server & ResourceLookup.bs(854467225)
+        ElseIf My.Settings.con = "tuy" Then
+            Dim arguments As String = ResourceLookup.bs(854467258) & My.Settings.server & ResourceLookup.bs(854467225)
             processCMDcon.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854467557)
             processCMDcon.StartInfo.Arguments = arguments
             processCMDcon.StartInfo.UseShellExecute = False
@@ -466,8 +466,8 @@ Public Class Form1
             processBA.Start()
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
-        ElseIf PingSettings.Settings.con = "len" Then
-            Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(PingSettings.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467173)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467095))
+        ElseIf My.Settings.con = "len" Then
+            Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467173)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467095))
             Dim processBA3 As New Process
             processBA3.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
             processBA3.StartInfo.Arguments = argument3
@@ -522,18 +522,18 @@ Public Class Form1
         ' those in browserconnector, in the same order; otherwise a dir accepted here launches
         ' nothing there.
         If MemberTextLabel.Text = ResourceLookup.bs(854466949) OrElse EvaluationLabel.Text = ResourceLookup.bs(854468784) Then
-            If PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466952)) Then
+            If My.Settings.dir.Contains(ResourceLookup.bs(854466952)) Then
                 browserconnector()
-            ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466981)) Then
+            ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466981)) Then
                 browserconnector()
-            ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466995)) Then
+            ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466995)) Then
                 browserconnector()
-            ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466882)) Then
+            ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466882)) Then
                 browserconnector()
-            ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466898)) Then
+            ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466898)) Then
                 browserconnector()
             Else
-                AppHost.MainWindow.SupportForm.Show()
+                form4.Show()
             End If
         Else
             MessageBox.Show(ResourceLookup.bs(854466913))
@@ -561,7 +561,7 @@ Public Class Form1
             BrowserTimer.Interval = 500
             BrowserTimer.Enabled = True
             BrowserButton.Visible = False
-        ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466952)) Then
+        ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466952)) Then
             ' The first matching marker wins, so a dir that contains several markers uses the
             ' earliest branch.
             Dim gameProcesses() As Process = Process.GetProcessesByName(ResourceLookup.bs(854466840))
@@ -570,7 +570,7 @@ Public Class Form1
             If gameProcesses.Count() > 0 Then
                 MessageBox.Show(ResourceLookup.bs(854466857))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+                Dim arguments As String = ResourceLookup.bs(854466802) & Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
                 Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
@@ -598,12 +598,12 @@ Public Class Form1
                 BrowserLocalTimer.Enabled = True
                 BrowserButton.Visible = False
             End If
-        ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466981)) Then
+        ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466981)) Then
             Dim gameProcesses() As Process = Process.GetProcessesByName(ResourceLookup.bs(854466568))
             If gameProcesses.Count() > 0 Then
                 MessageBox.Show(ResourceLookup.bs(854466586))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+                Dim arguments As String = ResourceLookup.bs(854466802) & Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
                 Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
@@ -629,12 +629,12 @@ Public Class Form1
                 BrowserLocalTimer.Enabled = True
                 BrowserButton.Visible = False
             End If
-        ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466995)) Then
+        ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466995)) Then
             Dim gameProcesses() As Process = Process.GetProcessesByName(ResourceLookup.bs(854468573))
             If gameProcesses.Count() > 0 Then
                 MessageBox.Show(ResourceLookup.bs(854468576))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+                Dim arguments As String = ResourceLookup.bs(854466802) & Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
                 Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
@@ -660,12 +660,12 @@ Public Class Form1
                 BrowserLocalTimer.Enabled = True
                 BrowserButton.Visible = False
             End If
-        ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466882)) Then
+        ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466882)) Then
             Dim gameProcesses() As Process = Process.GetProcessesByName(ResourceLookup.bs(854468516))
             If gameProcesses.Count() > 0 Then
                 MessageBox.Show(ResourceLookup.bs(854468520))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+                Dim arguments As String = ResourceLookup.bs(854466802) & Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
                 Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
@@ -691,12 +691,12 @@ Public Class Form1
                 BrowserLocalTimer.Enabled = True
                 BrowserButton.Visible = False
             End If
-        ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466898)) Then
+        ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466898)) Then
             Dim gameProcesses() As Process = Process.GetProcessesByName(ResourceLookup.bs(854468461))
             If gameProcesses.Count() > 0 Then
                 MessageBox.Show(ResourceLookup.bs(854468464))
             ElseIf MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-                Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+                Dim arguments As String = ResourceLookup.bs(854466802) & Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
                 Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
                 Processcmdbrowser.StartInfo.Arguments = arguments
                 Processcmdbrowser.StartInfo.UseShellExecute = False
@@ -736,7 +736,7 @@ Public Class Form1
     Private Sub BrowserTimer_Tick(sender As Object, e As System.EventArgs) Handles BrowserTimer.Tick
         BrowserTimer.Enabled = False
         BrowserButton.Visible = True
-        Dim argument As String = ResourceLookup.bs(854468404) & ToBase64(PingSettings.Settings.dir)
+        Dim argument As String = ResourceLookup.bs(854468404) & ToBase64(My.Settings.dir)
         Dim processBA As New Process
         processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
         processBA.StartInfo.Arguments = argument
@@ -780,7 +780,7 @@ Public Class Form1
         ConnectButtonTimer.Enabled = True
         ' An empty server shows a message and starts no connection, but the old helpers have
         ' already been stopped at this point.
-        If PingSettings.Settings.server = String.Empty Then
+        If My.Settings.server = String.Empty Then
             MessageBox.Show(ResourceLookup.bs(854468310))
         Else
             ' These checks are separate Ifs, not ElseIf. If both the member text and the
@@ -789,7 +789,7 @@ Public Class Form1
             If MemberTextLabel.Text = ResourceLookup.bs(854468329) Then trialconnection()
             If EvaluationLabel.Text = ResourceLookup.bs(854468784) Then evaluationconnection()
         End If
-        If PingSettings.Settings.gmedet = "GME" Then
+        If My.Settings.gmedet = "GME" Then
 
         ElseIf UdpCheckLabel.Text = ResourceLookup.bs(854468349) Then
 
@@ -812,18 +812,18 @@ Public Class Form1
 
     Private Sub RefreshBrowserButton_Click(sender As Object, e As System.EventArgs) Handles RefreshBrowserButton.Click
         If MemberTextLabel.Text = ResourceLookup.bs(854466949) OrElse EvaluationLabel.Text = ResourceLookup.bs(854468784) Then
-            If PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466952)) Then
+            If My.Settings.dir.Contains(ResourceLookup.bs(854466952)) Then
                 browserrere()
-            ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466981)) Then
+            ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466981)) Then
                 browserrere()
-            ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466995)) Then
+            ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466995)) Then
                 browserrere()
-            ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466882)) Then
+            ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466882)) Then
                 browserrere()
-            ElseIf PingSettings.Settings.dir.Contains(ResourceLookup.bs(854466898)) Then
+            ElseIf My.Settings.dir.Contains(ResourceLookup.bs(854466898)) Then
                 browserrere()
             Else
-                AppHost.MainWindow.SupportForm.Show()
+                form4.Show()
             End If
         Else
             MessageBox.Show(ResourceLookup.bs(854466913))
@@ -850,7 +850,7 @@ Public Class Form1
             csrProcess.Kill()
         Next
         If MemberTextLabel.Text = ResourceLookup.bs(854466949) Then
-            Dim arguments As String = ResourceLookup.bs(854466802) & AppHost.MainWindow.Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
+            Dim arguments As String = ResourceLookup.bs(854466802) & Form2.userbox.Text & ResourceLookup.bs(854466696) & KeyLabel.Text & ResourceLookup.bs(854469744)
             Processcmdbrowser.StartInfo.FileName = My.Application.Info.DirectoryPath + ResourceLookup.bs(854466734)
             Processcmdbrowser.StartInfo.Arguments = arguments
             Processcmdbrowser.StartInfo.UseShellExecute = False

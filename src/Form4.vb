@@ -1,7 +1,7 @@
 Imports System.Net.NetworkInformation
 ''' <summary>
 ''' Region picker window. Each location menu item stores a display name and a server address in
-''' PingSettings and saves them. It then pings that server and shows the round-trip time, or why
+''' My.Settings and saves them. It then pings that server and shows the round-trip time, or why
 ''' there is none, in PingLabel.
 ''' </summary>
 Public Class form4
@@ -15,19 +15,19 @@ Public Class form4
     ''' shows the last saved choice, so reopening the form reflects the current setting.
     ''' </summary>
     Private Sub form5_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        If PingSettings.Settings().display = String.Empty Then
+        If My.Settings.display = String.Empty Then
             Exit Sub
         End If
-        DisplayLabel.Text = PingSettings.Settings().display
+        DisplayLabel.Text = My.Settings.display
     End Sub
 
     ''' <summary>
     ''' Runs on every close path, both the Save button and the window's close box. It copies the
-    ''' saved display name to pingbox under the main window's dt(), so the main window shows
+    ''' saved display name to the main window's ServerSelectLabel, so the main window shows
     ''' whatever display holds at close, even if nothing was picked this time.
     ''' </summary>
     Private Sub form4_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        AppHost.MainWindow().dt().ServerSelectLabel.Text = PingSettings.Settings().display
+        Form1.ServerSelectLabel.Text = My.Settings.display
     End Sub
 
     ''' <summary>
@@ -38,21 +38,21 @@ Public Class form4
         DisplayLabel.Text = "Los Angeles"
         ' The stored name is read back from the label, so the text the user sees and the saved
         ' name always match.
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.1"
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.1"
         ' Saving happens before the ping, so the choice is kept even if the ping below throws or
         ' times out.
-        PingSettings.Settings().Save()
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         ' Send blocks the UI thread until a reply arrives or the send times out, and the form does
         ' not repaint meanwhile. If the send itself fails, the label shows why, after the settings
         ' were already saved.
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
             ' Only the second reply is kept and the first reply's time is discarded. Because there
             ' are two sends, a host that never answers costs two timeouts before the label changes.
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
             ' RoundtripTime is in milliseconds and is 0 whenever the reply status is not Success, so
             ' a reply without success shows its status, such as a timeout, instead.
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
@@ -63,14 +63,14 @@ Public Class form4
 
     Private Sub WestCoast2ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast2MenuItem.Click
         DisplayLabel.Text = "San Francisco"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.2"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.2"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -79,14 +79,14 @@ Public Class form4
 
     Private Sub WestCoast3ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast3MenuItem.Click
         DisplayLabel.Text = "San Jose"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.3"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.3"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -95,14 +95,14 @@ Public Class form4
 
     Private Sub WestCoast31ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast31MenuItem.Click
         DisplayLabel.Text = "San Diego"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.4"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.4"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -111,14 +111,14 @@ Public Class form4
 
     Private Sub WestCoast4ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast4MenuItem.Click
         DisplayLabel.Text = "Washington"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.5"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.5"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -127,14 +127,14 @@ Public Class form4
 
     Private Sub WestCoast5ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast5MenuItem.Click
         DisplayLabel.Text = "Oregon"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.6"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.6"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -144,14 +144,14 @@ Public Class form4
 
     Private Sub WestCoast6ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast6MenuItem.Click
         DisplayLabel.Text = "Las Vegas"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.7"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.7"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -160,14 +160,14 @@ Public Class form4
 
     Private Sub WestCoast7ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast7MenuItem.Click
         DisplayLabel.Text = "Arizona"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.8"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.8"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -180,14 +180,14 @@ Public Class form4
     ''' </summary>
     Private Sub WestCoast71ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast71MenuItem.Click
         DisplayLabel.Text = "Phoenix"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.9"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.9"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -196,14 +196,14 @@ Public Class form4
 
     Private Sub WestCoast8ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles WestCoast8MenuItem.Click
         DisplayLabel.Text = "Oklahoma"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.10"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.10"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -212,14 +212,14 @@ Public Class form4
 
     Private Sub TexasAion1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TexasAion1MenuItem.Click
         DisplayLabel.Text = "Dallas"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.11"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.11"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -228,14 +228,14 @@ Public Class form4
 
     Private Sub TexasAion2ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TexasAion2MenuItem.Click
         DisplayLabel.Text = "Houston"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.12"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.12"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -244,14 +244,14 @@ Public Class form4
 
     Private Sub TexasAion3ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TexasAion3MenuItem.Click
         DisplayLabel.Text = "Austin"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.13"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.13"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -260,14 +260,14 @@ Public Class form4
 
     Private Sub TexasAion4ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TexasAion4MenuItem.Click
         DisplayLabel.Text = "San Antonio"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.14"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.14"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -280,14 +280,14 @@ Public Class form4
     ''' </summary>
     Private Sub TexasAion41ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TexasAion41MenuItem.Click
         DisplayLabel.Text = "Atlanta"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.15"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.15"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -300,14 +300,14 @@ Public Class form4
     ''' </summary>
     Private Sub TexasAion42ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles TexasAion42MenuItem.Click
         DisplayLabel.Text = "New Orleans"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.16"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.16"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -316,14 +316,14 @@ Public Class form4
 
     Private Sub Chicago1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles Chicago1MenuItem.Click
         DisplayLabel.Text = "Chicago"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.17"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.17"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -332,14 +332,14 @@ Public Class form4
 
     Private Sub Germany1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles Germany1MenuItem.Click
         DisplayLabel.Text = "Berlin"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.18"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.18"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -348,14 +348,14 @@ Public Class form4
 
     Private Sub Germany2ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles Germany2MenuItem.Click
         DisplayLabel.Text = "Frankfurt"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.19"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.19"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -364,14 +364,14 @@ Public Class form4
 
     Private Sub Netherlands1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles Netherlands1MenuItem.Click
         DisplayLabel.Text = "Netherlands"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.20"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.20"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -380,14 +380,14 @@ Public Class form4
 
     Private Sub France1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles France1MenuItem.Click
         DisplayLabel.Text = "Paris"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.21"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.21"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         ' This handler sends one ping, not two, so the time shown here comes from the first reply.
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -396,14 +396,14 @@ Public Class form4
 
     Private Sub England1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles England1MenuItem.Click
         DisplayLabel.Text = "England"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.22"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.22"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -412,14 +412,14 @@ Public Class form4
 
     Private Sub EastCoast1ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles EastCoast1MenuItem.Click
         DisplayLabel.Text = "New Jersey"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.23"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.23"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -428,14 +428,14 @@ Public Class form4
 
     Private Sub EastCoast2ToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles EastCoast2MenuItem.Click
         DisplayLabel.Text = "New York"
-        PingSettings.Settings().display = DisplayLabel.Text
-        PingSettings.Settings().server = "203.0.113.24"
-        PingSettings.Settings().Save()
+        My.Settings.display = DisplayLabel.Text
+        My.Settings.server = "203.0.113.24"
+        My.Settings.Save()
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message
@@ -458,7 +458,7 @@ Public Class form4
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try
-            reply = PingSender.Send(PingSettings.Settings().server)
+            reply = PingSender.Send(My.Settings.server)
             PingLabel.Text = If(reply.Status = IPStatus.Success, reply.RoundtripTime.ToString(), reply.Status.ToString())
         Catch ex As Exception
             PingLabel.Text = ex.Message

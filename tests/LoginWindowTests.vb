@@ -10,7 +10,7 @@ Public Class LoginWindowTests
         Run(Sub()
                 Settings.user = "alice"
                 Settings.pass = Convert.ToBase64String(Text.Encoding.UTF8.GetBytes("secret"))
-                Dim window = AppHost.MainWindow.Form2
+                Dim window = Forms.Form2
                 window.Show()
                 WaitUntil(Function() Messages.Count > 0, 1500)
                 If InReleaseWindow(DateTime.UtcNow) Then
@@ -40,7 +40,7 @@ Public Class LoginWindowTests
     <Fact>
     Public Sub StatusCheckOffersActivationWhileTheLicenceIsInactive()
         Run(Sub()
-                Dim window = AppHost.MainWindow.Form2
+                Dim window = Forms.Form2
                 window.Timer1.Enabled = True
                 Assert.True(WaitUntil(Function() Not window.Timer1.Enabled))
                 Assert.False(SetVisible(window.Buttonloading))
@@ -53,7 +53,7 @@ Public Class LoginWindowTests
     Public Sub RememberPasswordSavesTheChoiceAndUncheckingClearsThePassword()
         Run(Sub()
                 Settings.pass = "stored"
-                Dim window = AppHost.MainWindow.Form2
+                Dim window = Forms.Form2
                 window.CheckBox1.Checked = True
                 Settings.Reload()
                 Assert.Equal("yes", Settings.lfpdub)
@@ -69,7 +69,7 @@ Public Class LoginWindowTests
     Public Sub LoginOpensTheMainWindowAsAMemberAndSavesTheProtectedPassword()
         Run(Sub()
                 Settings.lfpdub = "yes"
-                AppHost.MainWindow.Form2.passbox.Text = "secret"
+                Forms.Form2.passbox.Text = "secret"
                 Dim main = LogIn("loggedin")
                 Assert.True(main.Visible)
                 Assert.Equal(s.loggedin, main.MemberTextLabel.Text)
@@ -79,8 +79,8 @@ Public Class LoginWindowTests
                 Settings.Reload()
                 Assert.Equal("alice", Settings.user)
                 Assert.NotEqual("secret", Settings.pass)
-                Global.BrateRio.My.MyProject.Forms.Form2 = Nothing
-                Dim again = AppHost.MainWindow.Form2
+                Forms.Form2 = Nothing
+                Dim again = Forms.Form2
                 again.Show()
                 Assert.Equal("secret", again.passbox.Text)
             End Sub)
@@ -96,7 +96,7 @@ Public Class LoginWindowTests
                 main.Hide()
 
                 ' A newer latest version asks for the update and opens nothing.
-                Dim window = AppHost.MainWindow.Form2
+                Dim window = Forms.Form2
                 window.replybox.Text = String.Join(vbLf, {"loggedin", s.appver & "0.0", "abcd30", "abcdKEY7", s.latestversion})
                 Fire(window.loginbutton, "OnClick")
                 Assert.True(WaitUntil(Function() Messages.Contains(s.updating)))
@@ -118,8 +118,8 @@ Public Class LoginWindowTests
     <Fact>
     Public Sub ActivateShowsTheLicenceRefusal()
         Run(Sub()
-                Fire(AppHost.MainWindow.Form2.activatebutton, "OnClick")
-                Dim activation = Global.BrateRio.My.MyProject.Forms.FORM3
+                Fire(Forms.Form2.activatebutton, "OnClick")
+                Dim activation = Forms.FORM3
                 Assert.True(activation.Visible)
                 activation.keybox.Text = "ABCD-EFGH"
                 Fire(activation.activatebutton, "OnClick")
@@ -132,7 +132,7 @@ Public Class LoginWindowTests
     <Fact>
     Public Sub DeactivateShowsTheRefusalAndSwitchesToActivateWhileInactive()
         Run(Sub()
-                Dim window = AppHost.MainWindow.Form2
+                Dim window = Forms.Form2
                 window.loginbutton.Visible = True
                 window.deactivatelink.Visible = True
                 ClickLink(window.deactivatelink)
@@ -147,7 +147,7 @@ Public Class LoginWindowTests
     <Fact>
     Public Sub AccountLinksOpenTheirAddresses()
         Run(Sub()
-                Dim window = AppHost.MainWindow.Form2
+                Dim window = Forms.Form2
                 Assert.True(Opens(s.signupon, Sub() ClickLink(window.LinkLabel1)))
                 Assert.True(Opens(s.forgetit, Sub() ClickLink(window.LinkLabel2)))
                 Assert.True(Opens(s.deletecache, Sub() ClickLink(window.LinkLabel4)))
@@ -157,7 +157,7 @@ Public Class LoginWindowTests
     <Fact>
     Public Sub UpdaterIsSetUpOnTheLoginWindow()
         Run(Sub()
-                Dim window = AppHost.MainWindow.Form2
+                Dim window = Forms.Form2
                 Assert.Contains(window.AutomaticUpdater1, window.Controls.Cast(Of Control)())
                 Assert.Same(window, window.AutomaticUpdater1.ContainerForm)
             End Sub)

@@ -60,10 +60,10 @@ Public Class MainWindowTests
                 Assert.True(WaitUntil(Function() main.ConnectButton.Visible))
                 Assert.True(WaitUntil(Function() HelperLog().Contains("CHMODcsr") AndAlso HelperLog().Contains(" El")))
 
-                Global.BrateRio.My.MyProject.Forms.Form1 = Nothing
+                Forms.Form1 = Nothing
                 File.Delete(Path.Combine(App, "helpers.log"))
                 Settings.dvrset = "L"
-                main = AppHost.MainWindow.dt()
+                main = Forms.Form1
                 main.Show()
                 Assert.True(WaitUntil(Function() main.ConnectButton.Visible))
                 Pump(300)
@@ -134,7 +134,7 @@ Public Class MainWindowTests
                     Fire(main.ConnectButton, "OnClick")
                     Assert.True(WaitUntil(Function() Messages.Contains(ResourceLookup.bs(854469986))))
                 End Using
-                Global.BrateRio.My.MyProject.Forms.Form1 = Nothing
+                Forms.Form1 = Nothing
                 main = LogIn("loggedin")
                 Fire(main.ConnectButton, "OnClick")
                 Assert.True(WaitUntil(Function() main.UdpLoopLabel.Text = ResourceLookup.bs(854469857)))
@@ -194,7 +194,7 @@ Public Class MainWindowTests
                 main.MemberTextLabel.Text = s.loggedin
                 Settings.dir = "C:\Other"
                 Fire(main.BrowserButton, "OnClick")
-                Assert.True(AppHost.MainWindow.SupportForm.Visible)
+                Assert.True(Forms.form4.Visible)
 
                 Settings.dir = "C:\Games\" & ResourceLookup.bs(854466952)
                 StartNamed(ResourceLookup.bs(854466840))
@@ -248,13 +248,13 @@ Public Class MainWindowTests
         Run(Sub()
                 Dim main = LogIn("loggedin")
                 Fire(main.OptionsButton, "OnClick")
-                Assert.True(AppHost.MainWindow.OptionsForm.Visible AndAlso AppHost.MainWindow.OptionsForm.TopMost)
+                Assert.True(Forms.form4.Visible AndAlso Forms.form4.TopMost)
                 Fire(main.ProfileButton, "OnClick")
-                Assert.True(AppHost.MainWindow.ProfileForm.Visible AndAlso AppHost.MainWindow.ProfileForm.TopMost)
-                AppHost.MainWindow.SupportForm.Hide()
-                AppHost.MainWindow.SupportForm.TopMost = False
+                Assert.True(Forms.Form7.Visible AndAlso Forms.Form7.TopMost)
+                Forms.form4.Hide()
+                Forms.form4.TopMost = False
                 Fire(main.SupportButton, "OnClick")
-                Assert.True(AppHost.MainWindow.SupportForm.Visible AndAlso AppHost.MainWindow.SupportForm.TopMost)
+                Assert.True(Forms.form4.Visible AndAlso Forms.form4.TopMost)
             End Sub)
     End Sub
 
@@ -262,7 +262,7 @@ Public Class MainWindowTests
     Public Sub ClosingSendsAEndsTheHelpersAndClosesTheLoginWindow()
         Run(Sub()
                 Dim main = LogIn("loggedin")
-                Dim loginWindow = AppHost.MainWindow.Form2
+                Dim loginWindow = Forms.Form2
                 Dim csr = StartNamed("csr")
                 Assert.True(WaitUntil(Function() Process.GetProcessesByName("dnsEngine").Length > 0))
                 main.Close()

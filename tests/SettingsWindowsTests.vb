@@ -4,7 +4,7 @@ Public Class SettingsWindowsTests
     <Fact>
     Public Sub PickingALocationSavesItAndShowsThePing()
         Run(Sub()
-                Dim picker = AppHost.MainWindow.OptionsForm
+                Dim picker = Forms.form4
                 picker.Show()
                 picker.WestCoast1MenuItem.PerformClick()
                 Assert.Equal("Los Angeles", picker.DisplayLabel.Text)
@@ -19,7 +19,7 @@ Public Class SettingsWindowsTests
     Public Sub PingAgainPingsTheSavedServer()
         Run(Sub()
                 Settings.server = "127.0.0.1"
-                Dim picker = AppHost.MainWindow.OptionsForm
+                Dim picker = Forms.form4
                 picker.Show()
                 Fire(picker.PingButton, "OnClick")
                 Assert.True(Integer.TryParse(picker.PingLabel.Text, Nothing))
@@ -39,17 +39,17 @@ Public Class SettingsWindowsTests
     Public Sub ClosingThePickerShowsTheSavedNameOnTheMainWindow()
         Run(Sub()
                 Settings.display = "Berlin"
-                Dim picker = AppHost.MainWindow.OptionsForm
+                Dim picker = Forms.form4
                 picker.Show()
                 Assert.Equal("Berlin", picker.DisplayLabel.Text)
                 Fire(picker.CloseButton, "OnClick")
-                Assert.Equal("Berlin", AppHost.MainWindow.dt().ServerSelectLabel.Text)
+                Assert.Equal("Berlin", Forms.Form1.ServerSelectLabel.Text)
 
                 Settings.display = "Paris"
-                picker = AppHost.MainWindow.OptionsForm
+                picker = Forms.form4
                 picker.Show()
                 picker.Close()
-                Assert.Equal("Paris", AppHost.MainWindow.dt().ServerSelectLabel.Text)
+                Assert.Equal("Paris", Forms.Form1.ServerSelectLabel.Text)
             End Sub)
     End Sub
 
@@ -58,8 +58,8 @@ Public Class SettingsWindowsTests
         Run(Sub()
                 Settings.gmedet = "True"
                 Settings.dvrset = "False"
-                Dim loginWindow = AppHost.MainWindow.Form2
-                Dim dvr = AppHost.MainWindow.ProfileForm
+                Dim loginWindow = Forms.Form2
+                Dim dvr = Forms.Form7
                 dvr.Show()
                 Assert.True(dvr.GmeCheckBox.Checked)
                 Assert.False(dvr.CheckBox1dvr.Checked)

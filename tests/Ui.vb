@@ -32,6 +32,13 @@ Module Ui
         End Get
     End Property
 
+    ''' <summary>The program's forms, each its default instance as the program reaches it.</summary>
+    Public ReadOnly Property Forms As Global.BrateRio.My.MyProject.MyForms
+        Get
+            Return Global.BrateRio.My.MyProject.Forms
+        End Get
+    End Property
+
     Public Sub Run(body As Action)
         SyncLock work
             If uiThread Is Nothing Then
@@ -74,7 +81,7 @@ Module Ui
 
     ''' <summary>Ends the forms and helpers an earlier test left, and clears the logs.</summary>
     Private Sub Fresh()
-        With Global.BrateRio.My.MyProject.Forms
+        With Forms
             .Form1 = Nothing
             .Form2 = Nothing
             .form4 = Nothing
@@ -145,11 +152,11 @@ Module Ui
     ''' server's five-line reply is filled in and the login button clicked.
     ''' </summary>
     Public Function LogIn(first As String, Optional version As String = Nothing) As Form1
-        Dim window = AppHost.MainWindow.Form2
+        Dim window = Forms.Form2
         window.userbox.Text = "alice"
         window.replybox.Text = String.Join(vbLf, {first, s.appver & If(version, Session.GetMyVersion()), "abcd30", "abcdKEY7", "current"})
         Fire(window.loginbutton, "OnClick")
-        Return AppHost.MainWindow.dt()
+        Return Forms.Form1
     End Function
 
     ''' <summary>Starts a helper stand-in under the given process name, as an outside program.</summary>
