@@ -103,10 +103,10 @@ Public Class Form2
         End If
     End Sub
 
-    Private Sub linkLabel1_liinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         System.Diagnostics.Process.Start(s.signupon)
     End Sub
-    Private Sub LinkLabel2_liinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         System.Diagnostics.Process.Start(s.forgetit)
 
     End Sub
@@ -125,11 +125,11 @@ Public Class Form2
     Private Sub activatebutton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles activatebutton.Click
         FORM3.Show()
     End Sub
-    Private Sub LinkLabel4_liinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
         System.Diagnostics.Process.Start(s.deletecache)
     End Sub
    
-    Private Sub deactivatelink_liinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles deactivatelink.LinkClicked
+    Private Sub deactivatelink_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles deactivatelink.LinkClicked
         Try
             Session.DeactivateUser(False)
         Catch ex As Exception
@@ -145,11 +145,11 @@ Public Class Form2
 
         End If
     End Sub
-    Private Shared Function ValidateCert(sender As Object, cert As X509Certificate, chain As X509Chain, ssllpe As SslPolicyErrors) As Boolean
-        Return ssllpe = SslPolicyErrors.None
+    Private Shared Function ValidateCert(sender As Object, cert As X509Certificate, chain As X509Chain, policyErrors As SslPolicyErrors) As Boolean
+        Return policyErrors = SslPolicyErrors.None
     End Function
     Private Sub loginbutton_click(ByVal sender As Object, ByVal e As EventArgs) Handles loginbutton.Click
-        ' The button stays hidden for two seconds to block repeat clicks. Timer2_tick shows it
+        ' The button stays hidden for two seconds to block repeat clicks. logintimer_Tick shows it
         ' again. This overrides the designer's 3000 ms.
         logintimer.Interval = 2000
         logintimer.Enabled = True
@@ -226,7 +226,7 @@ Public Class Form2
             End If
         End If
     End Sub
-    Private Sub Timer2_tick(sender As Object, e As EventArgs) Handles logintimer.Tick
+    Private Sub logintimer_Tick(sender As Object, e As EventArgs) Handles logintimer.Tick
         logintimer.Enabled = False
         loginbutton.Visible = True
     End Sub

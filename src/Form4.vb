@@ -14,7 +14,7 @@ Public Class form4
     ''' When no name is stored, the label keeps its designer text "Pick A Location". Otherwise it
     ''' shows the last saved choice, so reopening the form reflects the current setting.
     ''' </summary>
-    Private Sub form5_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub form4_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         If My.Settings.display = String.Empty Then
             Exit Sub
         End If
@@ -446,7 +446,7 @@ Public Class form4
     ''' The choice was already saved when it was picked, so this button only closes the form.
     ''' Closing runs FormClosing, which hands the name to the main window.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As System.EventArgs) Handles CloseButton.Click
+    Private Sub CloseButton_Click(sender As Object, e As System.EventArgs) Handles CloseButton.Click
         Me.Close()
     End Sub
 
@@ -454,7 +454,7 @@ Public Class form4
     ''' Pings the last saved server again with a single send and does not change the stored
     ''' settings. It blocks and reports a failed ping or send the same way as the menu handlers.
     ''' </summary>
-    Private Sub button4_Click(sender As Object, e As System.EventArgs) Handles PingButton.Click
+    Private Sub PingButton_Click(sender As Object, e As System.EventArgs) Handles PingButton.Click
         Dim PingSender As New Ping()
         Dim reply As PingReply
         Try

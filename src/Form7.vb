@@ -11,7 +11,7 @@ Public Class Form7
         End If
     End Sub
     'Click Events' -
-    Private Sub CheckBox4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GmeCheckBox.Click
+    Private Sub GmeCheckBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GmeCheckBox.Click
         ' Click fires after the box toggles, so CheckState already holds the new choice.
         If GmeCheckBox.CheckState = CheckState.Checked Then
             My.Settings.gmedet = "True"
