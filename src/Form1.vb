@@ -63,11 +63,11 @@ Public Class Form1
         Else
             ' Same formula as the GME branch with the "udp" prefix, so the two modes differ only
             ' in the prefix.
-            Dim equation3 As String = "udp" & sysTime.Year * sysTime.Year + sysTime.Month * sysTime.Day + sysTime.Day * sysTime.Day
+            equation = "udp" & sysTime.Year * sysTime.Year + sysTime.Month * sysTime.Day + sysTime.Day * sysTime.Day
 
             Dim processpython As New Process
             processpython.StartInfo.FileName = My.Application.Info.DirectoryPath + "\dnsEngine.exe"
-            processpython.StartInfo.Arguments = equation3
+            processpython.StartInfo.Arguments = equation
             processpython.StartInfo.UseShellExecute = False
             processpython.StartInfo.CreateNoWindow = True
             processpython.Start()
@@ -124,30 +124,30 @@ Public Class Form1
         ' CHMODcsr is started with " A" and is not waited for, so the kills below follow at once.
         Dim argument As String = " A"
 
-        Dim processBA As New Process
-        processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-        processBA.StartInfo.Arguments = argument
-        processBA.StartInfo.UseShellExecute = False
-        processBA.StartInfo.CreateNoWindow = True
-        processBA.Start()
+        Dim processCHMODcsr As New Process
+        processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+        processCHMODcsr.StartInfo.Arguments = argument
+        processCHMODcsr.StartInfo.UseShellExecute = False
+        processCHMODcsr.StartInfo.CreateNoWindow = True
+        processCHMODcsr.Start()
 
         ' Same value the listener's catch block sets to stop its loop.
         UdpLoopLabel.Text = "A"
-        Dim ConsultMIKE() As Process
+        Dim dnsProcesses() As Process
         ' Kills every process with these names, not only those this form started.
-        ConsultMIKE = Process.GetProcessesByName("dnsEngine")
-        For Each discussao As Process In ConsultMIKE
-            discussao.Kill()
+        dnsProcesses = Process.GetProcessesByName("dnsEngine")
+        For Each dnsProcess As Process In dnsProcesses
+            dnsProcess.Kill()
         Next
-        Dim PET() As Process
-        PET = Process.GetProcessesByName("MMTC")
-        For Each ling As Process In PET
-            ling.Kill()
+        Dim mmtcProcesses() As Process
+        mmtcProcesses = Process.GetProcessesByName("MMTC")
+        For Each mmtcProcess As Process In mmtcProcesses
+            mmtcProcess.Kill()
         Next
-        Dim TVBOX() As Process
-        TVBOX = Process.GetProcessesByName("csr")
-        For Each movie As Process In TVBOX
-            movie.Kill()
+        Dim csrProcesses() As Process
+        csrProcesses = Process.GetProcessesByName("csr")
+        For Each csrProcess As Process In csrProcesses
+            csrProcess.Kill()
         Next
     End Sub
 
@@ -160,13 +160,13 @@ Public Class Form1
 
         Else
 
-            Dim argument5 As String = " El"
-            Dim processBA5 As New Process
-            processBA5.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA5.StartInfo.Arguments = argument5
-            processBA5.StartInfo.UseShellExecute = False
-            processBA5.StartInfo.CreateNoWindow = True
-            processBA5.Start()
+            Dim argument As String = " El"
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
         End If
         ' The connect button stays hidden from load until this first tick, about 2 seconds later.
         ConnectButton.Visible = True
@@ -236,12 +236,12 @@ Public Class Form1
         ' checking that the helper is up.
         ConnectTimer.Enabled = False
         Dim argument As String = ResourceLookup.bs(854469873)
-        Dim processBA As New Process
-        processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-        processBA.StartInfo.Arguments = argument
-        processBA.StartInfo.UseShellExecute = False
-        processBA.StartInfo.CreateNoWindow = True
-        processBA.Start()
+        Dim processCHMODcsr As New Process
+        processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+        processCHMODcsr.StartInfo.Arguments = argument
+        processCHMODcsr.StartInfo.UseShellExecute = False
+        processCHMODcsr.StartInfo.CreateNoWindow = True
+        processCHMODcsr.Start()
         TunnelLabel.Text = ResourceLookup.bs(854469767)
         TunnelLabel.ForeColor = Color.LawnGreen
     End Sub
@@ -301,13 +301,13 @@ Public Class Form1
             Processcmdbrowser.Start()
             TunnelLabel.ForeColor = Color.LawnGreen
             TunnelLabel.Text = ResourceLookup.bs(854469767)
-            Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
-            Dim processBA As New Process
-            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA.StartInfo.Arguments = argument2
-            processBA.StartInfo.UseShellExecute = False
-            processBA.StartInfo.CreateNoWindow = True
-            processBA.Start()
+            Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
             ' PlinkTimer sends the follow-up command 1 s later, giving the helper time to start
             ' first.
             PlinkTimer.Interval = 1000
@@ -322,26 +322,26 @@ Public Class Form1
             processCMDcon.Start()
             TunnelLabel.ForeColor = Color.LawnGreen
             TunnelLabel.Text = ResourceLookup.bs(854467581)
-            Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
-            Dim processBA As New Process
-            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA.StartInfo.Arguments = argument2
-            processBA.StartInfo.UseShellExecute = False
-            processBA.StartInfo.CreateNoWindow = True
-            processBA.Start()
+            Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
         End If
         If My.Settings.con = "len" Then
             ' Each field is Base64 encoded, so spaces or quotes in the server name cannot split
             ' the command line.
-            Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467490)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467423))
-            Dim processBA3 As New Process
-            processBA3.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA3.StartInfo.Arguments = argument3
-            processBA3.StartInfo.UseShellExecute = False
-            processBA3.StartInfo.CreateNoWindow = True
-            processBA3.Start()
+            Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467490)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467423))
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
             TunnelLabel.Text = ResourceLookup.bs(854470068)
             TunnelLabel.ForeColor = Color.White
             ConnectTimer.Interval = 1000
@@ -364,13 +364,13 @@ Public Class Form1
             processCMDcon.Start()
             TunnelLabel.ForeColor = Color.LawnGreen
             TunnelLabel.Text = ResourceLookup.bs(854469767)
-            Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
-            Dim processBA As New Process
-            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA.StartInfo.Arguments = argument2
-            processBA.StartInfo.UseShellExecute = False
-            processBA.StartInfo.CreateNoWindow = True
-            processBA.Start()
+            Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
         ElseIf My.Settings.con = "tuy" Then
@@ -383,24 +383,24 @@ Public Class Form1
             processCMDcon.Start()
             TunnelLabel.ForeColor = Color.LawnGreen
             TunnelLabel.Text = ResourceLookup.bs(854467581)
-            Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
-            Dim processBA As New Process
-            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA.StartInfo.Arguments = argument2
-            processBA.StartInfo.UseShellExecute = False
-            processBA.StartInfo.CreateNoWindow = True
-            processBA.Start()
+            Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
         End If
         If My.Settings.con = "len" AndAlso ModeLabel.Text = "BrateRio" Then
-            Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467333)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467370))
-            Dim processBA3 As New Process
-            processBA3.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA3.StartInfo.Arguments = argument3
-            processBA3.StartInfo.UseShellExecute = False
-            processBA3.StartInfo.CreateNoWindow = True
-            processBA3.Start()
+            Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467333)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467370))
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
             TunnelLabel.Text = ResourceLookup.bs(854470068)
             TunnelLabel.ForeColor = Color.White
             ConnectButton.Visible = False
@@ -409,13 +409,13 @@ Public Class Form1
         ElseIf My.Settings.con = "len" AndAlso ModeLabel.Text = ResourceLookup.bs(854467295) Then
             ' The key and the suffix are joined before encoding, so the helper receives them as
             ' one Base64 field.
-            Dim argument4 As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(Form2.userbox.Text) & ResourceLookup.bs(854467415) & ToBase64(KeyLabel.Text & ResourceLookup.bs(854469744))
-            Dim processBA4 As New Process
-            processBA4.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA4.StartInfo.Arguments = argument4
-            processBA4.StartInfo.UseShellExecute = False
-            processBA4.StartInfo.CreateNoWindow = True
-            processBA4.Start()
+            Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(Form2.userbox.Text) & ResourceLookup.bs(854467415) & ToBase64(KeyLabel.Text & ResourceLookup.bs(854469744))
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
             TunnelLabel.Text = ResourceLookup.bs(854470068)
             TunnelLabel.ForeColor = Color.White
             ConnectTimer.Interval = 1000
@@ -437,13 +437,13 @@ Public Class Form1
             processCMDcon.Start()
             TunnelLabel.ForeColor = Color.LawnGreen
             TunnelLabel.Text = ResourceLookup.bs(854469767)
-            Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
-            Dim processBA As New Process
-            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA.StartInfo.Arguments = argument2
-            processBA.StartInfo.UseShellExecute = False
-            processBA.StartInfo.CreateNoWindow = True
-            processBA.Start()
+            Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
         ElseIf My.Settings.con = "tuy" Then
@@ -457,23 +457,23 @@ Public Class Form1
             TunnelLabel.ForeColor = Color.LawnGreen
             TunnelLabel.Text = ResourceLookup.bs(854467581)
             ConnectButton.Visible = False
-            Dim argument2 As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
-            Dim processBA As New Process
-            processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA.StartInfo.Arguments = argument2
-            processBA.StartInfo.UseShellExecute = False
-            processBA.StartInfo.CreateNoWindow = True
-            processBA.Start()
+            Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854469682)
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
             PlinkTimer.Interval = 1000
             PlinkTimer.Enabled = True
         ElseIf My.Settings.con = "len" Then
-            Dim argument3 As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467173)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467095))
-            Dim processBA3 As New Process
-            processBA3.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-            processBA3.StartInfo.Arguments = argument3
-            processBA3.StartInfo.UseShellExecute = False
-            processBA3.StartInfo.CreateNoWindow = True
-            processBA3.Start()
+            Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(My.Settings.server) & ResourceLookup.bs(854467477) & ToBase64(ResourceLookup.bs(854467173)) & ResourceLookup.bs(854467415) & ToBase64(ResourceLookup.bs(854467095))
+            Dim processCHMODcsr As New Process
+            processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+            processCHMODcsr.StartInfo.Arguments = argument
+            processCHMODcsr.StartInfo.UseShellExecute = False
+            processCHMODcsr.StartInfo.CreateNoWindow = True
+            processCHMODcsr.Start()
             TunnelLabel.Text = ResourceLookup.bs(854470068)
             TunnelLabel.ForeColor = Color.White
             ConnectTimer.Interval = 1000
@@ -487,12 +487,12 @@ Public Class Form1
     Private Sub PlinkTimer_Tick(sender As Object, e As System.EventArgs) Handles PlinkTimer.Tick
         PlinkTimer.Enabled = False
         Dim argument As String = ResourceLookup.bs(854469873)
-        Dim processBA As New Process
-        processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-        processBA.StartInfo.Arguments = argument
-        processBA.StartInfo.UseShellExecute = False
-        processBA.StartInfo.CreateNoWindow = True
-        processBA.Start()
+        Dim processCHMODcsr As New Process
+        processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+        processCHMODcsr.StartInfo.Arguments = argument
+        processCHMODcsr.StartInfo.UseShellExecute = False
+        processCHMODcsr.StartInfo.CreateNoWindow = True
+        processCHMODcsr.Start()
     End Sub
 
     ''' <summary>
@@ -737,23 +737,23 @@ Public Class Form1
         BrowserTimer.Enabled = False
         BrowserButton.Visible = True
         Dim argument As String = ResourceLookup.bs(854468404) & ToBase64(My.Settings.dir)
-        Dim processBA As New Process
-        processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-        processBA.StartInfo.Arguments = argument
-        processBA.StartInfo.UseShellExecute = False
-        processBA.StartInfo.CreateNoWindow = True
-        processBA.Start()
+        Dim processCHMODcsr As New Process
+        processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+        processCHMODcsr.StartInfo.Arguments = argument
+        processCHMODcsr.StartInfo.UseShellExecute = False
+        processCHMODcsr.StartInfo.CreateNoWindow = True
+        processCHMODcsr.Start()
     End Sub
 
     Private Sub BrowserLocalTimer_Tick(sender As Object, e As System.EventArgs) Handles BrowserLocalTimer.Tick
         BrowserLocalTimer.Enabled = False
         Dim argument As String = ResourceLookup.bs(854469663) & ToBase64(ResourceLookup.bs(854469666)) & ResourceLookup.bs(854468409)
-        Dim processBA As New Process
-        processBA.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
-        processBA.StartInfo.Arguments = argument
-        processBA.StartInfo.UseShellExecute = False
-        processBA.StartInfo.CreateNoWindow = True
-        processBA.Start()
+        Dim processCHMODcsr As New Process
+        processCHMODcsr.StartInfo.FileName = My.Application.Info.DirectoryPath + "\CHMODcsr.exe"
+        processCHMODcsr.StartInfo.Arguments = argument
+        processCHMODcsr.StartInfo.UseShellExecute = False
+        processCHMODcsr.StartInfo.CreateNoWindow = True
+        processCHMODcsr.Start()
         BrowserTimer.Interval = 4000
         BrowserTimer.Enabled = True
     End Sub
