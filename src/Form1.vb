@@ -5,7 +5,7 @@ Imports System.Net
 Imports System.IO
 Imports System.Runtime.InteropServices.Marshal
 Imports Microsoft.Win32
-Imports AutomaticUpdater
+Imports wyDay.Controls
 Public Class Form1
 
     ''' <summary>
@@ -32,12 +32,7 @@ Public Class Form1
     ''' containing such characters reach the helper altered. For "ab" the result is "YWI=".
     ''' </summary>
     Public Function ToBase64(ByVal Input As String)
-        Dim Bytes() As Byte = System.Text.Encoding.ASCII.GetBytes(Input)
-        Dim Base64 As String
-
-        Base64 = Convert.ToBase64String(Bytes)
-
-        Return Base64
+        Return Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(Input))
     End Function
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -154,7 +149,7 @@ Public Class Form1
     Private Sub DvrTimer_Tick(sender As Object, e As System.EventArgs) Handles DvrTimer.Tick
         DvrTimer.Enabled = False
         ' "L" sends nothing. Any other value, including empty, sends " El" once.
-        If (My.Settings.dvrset = "L") Then
+        If My.Settings.dvrset = "L" Then
 
 
 

@@ -36,7 +36,7 @@ Public Class Form2
             ' A stored value that is plain Base64 but not DPAPI-protected still loads this way.
             ' Text that is not Base64 throws FormatException from the Try, and that is not caught
             ' here.
-            Return CStr(ConvertFromBase64(stored))
+            Return ConvertFromBase64(stored)
         End Try
     End Function
 
@@ -69,7 +69,7 @@ Public Class Form2
         If My.Settings.pass = String.Empty Then
 
         Else
-            passbox.Text = (UnprotectPassword(My.Settings.pass))
+            passbox.Text = UnprotectPassword(My.Settings.pass)
         End If
     End Sub
 
@@ -97,7 +97,7 @@ Public Class Form2
             Form1.AccountLabel.Text = s.bannedcaption
             Form1.ExpiryDateLabel.Text = s.currentmessage
             Form1.MemberTextLabel.Text = s.banned
-            Form1.ExpiryTextLabel.Text = (login) & s.lesson
+            Form1.ExpiryTextLabel.Text = login & s.lesson
             Me.Hide()
             Form1.Show()
         End If
@@ -155,7 +155,7 @@ Public Class Form2
         logintimer.Enabled = True
         loginbutton.Visible = False
 
-        loginavailable.Text = (s.connecting)
+        loginavailable.Text = s.connecting
         If My.Settings.lfpdub = s.yes Then
             My.Settings.user = userbox.Text
             My.Settings.pass = ProtectPassword(passbox.Text)
@@ -177,11 +177,10 @@ Public Class Form2
                 ' string.
                 siteurl = s.url & Uri.EscapeDataString(userbox.Text) & s.phppass & Uri.EscapeDataString(passbox.Text)
                 Using web As New WebClient()
-                    Dim wb As String = web.DownloadString(siteurl)
-                    replybox.Text = (wb)
+                    replybox.Text = web.DownloadString(siteurl)
                 End Using
             Catch siteex As Exception
-                loginavailable.Text = (s.errorhere)
+                loginavailable.Text = s.errorhere
                 MessageBox.Show(s.badconnection)
 
             End Try
@@ -193,12 +192,12 @@ Public Class Form2
                 MessageBox.Show(s.updating)
             ElseIf replybox.Lines(1) = s.appver & Session.GetMyVersion() AndAlso replybox.Lines(0) = "loggedin" Then
                 Try
-                    Form1.MemberTextLabel.Text = (s.loggedin)
+                    Form1.MemberTextLabel.Text = s.loggedin
                     ' Remove(0, 4) drops a four-character prefix, so "abcd30" shows "30". A line
                     ' shorter than four characters throws, and the Catch shows s.errorcontact.
-                    Form1.ExpiryTextLabel.Text = (replybox.Lines(2)).Remove(0, 4)
-                    Form1.KeyLabel.Text = (replybox.Lines(3)).Remove(0, 4)
-                    Form1.FooterLabel.Text = (Session.GetMyVersion)
+                    Form1.ExpiryTextLabel.Text = replybox.Lines(2).Remove(0, 4)
+                    Form1.KeyLabel.Text = replybox.Lines(3).Remove(0, 4)
+                    Form1.FooterLabel.Text = Session.GetMyVersion
                     Me.Hide()
                     Form1.Show()
                 Catch logex As Exception
@@ -207,10 +206,10 @@ Public Class Form2
 
             ElseIf replybox.Lines(1) = s.appver & Session.GetMyVersion() AndAlso replybox.Lines(0) = s.expiredreply Then
                 Try
-                    Form1.MemberTextLabel.Text = (s.tabat)
+                    Form1.MemberTextLabel.Text = s.tabat
                     Form1.ConnectButton.Visible = True
-                    Form1.ExpiryTextLabel.Text = (s.upds)
-                    Form1.FooterLabel.Text = (Session.GetMyVersion)
+                    Form1.ExpiryTextLabel.Text = s.upds
+                    Form1.FooterLabel.Text = Session.GetMyVersion
                     Me.Hide()
                     Form1.Show()
                 Catch validex As Exception
