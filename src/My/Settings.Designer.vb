@@ -315,7 +315,7 @@ End Namespace
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
  Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
  Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
-Friend Module Resources2
+Friend Module Resources
     
     Private resourceMan As Global.System.Resources.ResourceManager
     
